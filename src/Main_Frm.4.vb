@@ -1,0 +1,210 @@
+Partial Public Class Main_Frm
+    Inherits System.Windows.Forms.Form
+
+    '==========================================================
+    Private Sub Panel11_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Panel11.MouseUp
+        ' Only the exact text "True" counts as full screen. Any other value, including Nothing,
+        ' takes the Else branch and removes the menu.
+        If Full_Screen_Str = "True" Then
+            ' This sets the form's own ContextMenuStrip, not Panel11's, so the menu applies to the
+            ' whole form once full screen is on.
+            ContextMenuStrip = ContextMenuStrip1
+            If e.Button = Windows.Forms.MouseButtons.Right Then
+                AddHandler ExitFullScreenToolStripMenuItem.Click, AddressOf ExitFullScreenToolStripMenuItem_Click
+            End If
+        Else
+            ContextMenuStrip = Nothing
+        End If
+    End Sub
+    '==========================================================
+    Private Sub UpdateToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem1.Click
+        ' This reuses the button's handler, so the menu item and the button follow one code path.
+        UpdateBtm_Click(UpdateBtm, AcceptButton)
+    End Sub
+
+    Private Sub RenameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RenameToolStripMenuItem.Click
+        Rename_Btm_Click(Rename_Btm, AcceptButton)
+    End Sub
+
+    Private Sub DeleteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem1.Click
+        DeleteBtm_Click(DeleteBtm, AcceptButton)
+        ' The form's menu is cleared after deleting, so the full-screen menu no longer appears
+        ' until the next right-click in full screen sets it again.
+        ContextMenuStrip = Nothing
+    End Sub
+    '==========================================================
+    Private Sub DataGridView1_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles DataGridView1.MouseUp
+    End Sub
+    '==========================================================
+    Private Sub ContextMenuStrip2_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip2.Opening
+
+    End Sub
+
+    '==========================================================
+    Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
+        Help_Frm.Show()
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        ' About is modal and blocks this form; Help above is opened modeless.
+        About_Frm.ShowDialog()
+    End Sub
+
+    Private Sub Timer10_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer10.Tick
+        ' With the counter starting at 0, the first three ticks raise it to 3 and the fourth hides
+        ' the button. The counter then stays at 3, so every later tick hides it again.
+        If Timer10_counter = 3 Then
+            Zoom_Btm.Visible = False
+        Else
+            Timer10_counter = Timer10_counter + 1
+
+        End If
+    End Sub
+
+    Private Sub Zoom_Btm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Zoom_Btm.Click
+        If Zoom_Str = "Out" Then
+            ' Panel9 is hidden only here; the compact branch leaves its visibility as it is.
+            Panel9.Visible = False
+            Panel3.Width = 1050
+            Panel3.Height = 225
+            Panel1.Width = 1050
+            Panel1.Height = 225
+            ' Panel3 must be resized before this line, because centring uses its new width. For
+            ' example, a 1280-wide form gives 640 - 525 = 115.
+            Panel3.Left = (Me.Width / 2) - (Panel3.Width / 2)
+            Panel3.Top = (Me.Height / 2) - (Panel3.Height / 2)
+            Dim Zoom_Font_, Zoom_Label_Font_ As Font
+            ' If no installed family has this name, the Font constructor falls back to a default
+            ' family. The size is in points.
+            Zoom_Font_ = New Font("Zoom_Font", 55)
+            Zoom_Label_Font_ = New Font("Zoom_Label_Font", 12)
+            Days_Lbl.Width = 250
+            Days_Lbl.Height = 125
+            Days_Lbl.Left = 27
+            Days_Lbl.Top = 33
+            Label2.Top = 175
+            Label2.Left = 130
+            Days_Lbl.Font = Zoom_Font_
+            Label2.Font = Zoom_Label_Font_
+            Hours_Lbl.Width = 175
+            Hours_Lbl.Height = 125
+            Hours_Lbl.Left = 293
+            Hours_Lbl.Top = 33
+            Label4.Top = 175
+            Label4.Left = 355
+            Hours_Lbl.Font = Zoom_Font_
+            Label4.Font = Zoom_Label_Font_
+            Mins_Lbl.Width = 175
+            Mins_Lbl.Height = 125
+            Mins_Lbl.Left = 485
+            Mins_Lbl.Top = 33
+            Label5.Top = 175
+            Label5.Left = 555
+            Mins_Lbl.Font = Zoom_Font_
+            Label5.Font = Zoom_Label_Font_
+            Secs_Lbl.Width = 175
+            Secs_Lbl.Height = 125
+            Secs_Lbl.Left = 677
+            Secs_Lbl.Top = 33
+            Label6.Top = 175
+            Label6.Left = 745
+            Secs_Lbl.Font = Zoom_Font_
+            Label6.Font = Zoom_Label_Font_
+            Label3.Width = 35
+            Label3.Height = 125
+            Label3.Left = 852
+            Label3.Top = 33
+            ' In the large layout Label3 uses the small label font. The compact branch gives it
+            ' the value font instead.
+            Label3.Font = Zoom_Label_Font_
+            MilSecs_Lbl.Width = 125
+            MilSecs_Lbl.Height = 125
+            MilSecs_Lbl.Left = 887
+            MilSecs_Lbl.Top = 33
+            Label7.Top = 175
+            Label7.Left = 925
+            MilSecs_Lbl.Font = Zoom_Font_
+            Label7.Font = Zoom_Label_Font_
+
+            ' The image shows what the next click will do, matching the tooltip chosen on hover.
+            Zoom_Btm.Image = My.Resources.Zoom_Out
+            ' The state flips only after the layout is applied. The ElseIf below keeps the same
+            ' click from running the compact branch straight afterwards.
+            Zoom_Str = "In"
+
+        ElseIf Zoom_Str = "In" Then
+
+            Panel3.Width = 355
+            Panel3.Height = 57
+            Panel1.Width = 355
+            Panel1.Height = 57
+            ' The halves are Doubles, and assigning them to Left rounds. For example, 640 - 177.5
+            ' = 462.5 becomes 462.
+            Panel3.Left = (Me.Width / 2) - (Panel3.Width / 2)
+            Panel3.Top = (Me.Height / 2) - (Panel3.Height / 2)
+            Dim Zoom_Font_, Zoom_Label_Font_ As Font
+            Zoom_Font_ = New Font("Zoom_Font", 12)
+            Zoom_Label_Font_ = New Font("Zoom_Label_Font", 8.25)
+            Days_Lbl.Width = 64
+            Days_Lbl.Height = 20
+            Days_Lbl.Left = 13
+            Days_Lbl.Top = 14
+            Label2.Left = 28
+            Label2.Top = 38
+            Days_Lbl.Font = Zoom_Font_
+            Label2.Font = Zoom_Label_Font_
+            Hours_Lbl.Width = 64
+            Hours_Lbl.Height = 20
+            Hours_Lbl.Left = 87
+            Hours_Lbl.Top = 14
+            Label4.Left = 103
+            Label4.Top = 38
+            Hours_Lbl.Font = Zoom_Font_
+            Label4.Font = Zoom_Label_Font_
+            Mins_Lbl.Width = 64
+            Mins_Lbl.Height = 20
+            Mins_Lbl.Left = 162
+            Mins_Lbl.Top = 14
+            Label5.Left = 179
+            Label5.Top = 38
+            Mins_Lbl.Font = Zoom_Font_
+            Label5.Font = Zoom_Label_Font_
+            Secs_Lbl.Width = 64
+            Secs_Lbl.Height = 20
+            Secs_Lbl.Left = 237
+            Secs_Lbl.Top = 14
+            Label6.Left = 255
+            Label6.Top = 38
+            Secs_Lbl.Font = Zoom_Font_
+            Label6.Font = Zoom_Label_Font_
+            Label3.Width = 10
+            Label3.Height = 20
+            Label3.Left = 297
+            Label3.Top = 14
+            Label3.Font = Zoom_Font_
+            MilSecs_Lbl.Width = 31
+            MilSecs_Lbl.Height = 20
+            MilSecs_Lbl.Left = 307
+            MilSecs_Lbl.Top = 14
+            Label7.Left = 311
+            Label7.Top = 38
+            MilSecs_Lbl.Font = Zoom_Font_
+            Label7.Font = Zoom_Label_Font_
+            Zoom_Btm.Image = My.Resources.Zoom_In
+            Zoom_Str = "Out"
+        End If
+    End Sub
+
+    Private Sub Zoom_Btm_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Zoom_Btm.MouseHover
+        ' Nothing or any value other than "Out" shows "Zoom Out".
+        If Zoom_Str = "Out" Then
+            ToolTip1.SetToolTip(Zoom_Btm, "Zoom In")
+        Else
+            ToolTip1.SetToolTip(Zoom_Btm, "Zoom Out")
+        End If
+    End Sub
+    Private Sub HelpToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripButton.Click
+        Help_Frm.Show()
+    End Sub
+
+End Class
