@@ -224,4 +224,48 @@ Partial Public Class Main_Frm
 200:
     End Sub
 
+    Public Sub Search_Date()
+
+        'Open the files of saved dates (SD.txt) and yearly events (MD.txt) and list them
+
+        Dim Path As String
+
+        If System.Environment.OSVersion.Version.Major >= 6 Then
+            Path = Application.LocalUserAppDataPath
+        Else
+            Path = My.Application.Info.DirectoryPath
+        End If
+
+        ' A reload after an edit keeps the row that was current.
+        If DataGridView1.RowCount > 0 Then Row_no = DataGridView1.CurrentRow.Index
+
+        DataGridView1.Rows.Clear()
+
+        For Type = 0 To 1
+            DateTreeView.Nodes.Item(Type).Nodes.Clear()
+
+            Dim File_Name As String = Path & IIf(Type = 0, "\SD.txt", "\MD.txt")
+            If My.Computer.FileSystem.FileExists(File_Name) Then
+                For Each Line As String In System.IO.File.ReadAllLines(File_Name)
+                    ' Each line is "description,date,time"; a yearly event's date "March, 14" holds one
+                    ' more comma, so the date and time are taken from the end of the line.
+                    Dim Fields() As String = Split(Line, ",")
+                    Dim Date_Start As Integer = UBound(Fields) - 1 - Type
+                    If Date_Start < 1 Then Continue For
+
+                    Dim Desc As String = Join(Fields.Take(Date_Start).ToArray(), ",")
+                    DateTreeView.Nodes.Item(Type).Nodes.Add(Desc)
+                    If Type = Dates_Type Then
+                        DataGridView1.Rows.Add(Desc, Join(Fields.Skip(Date_Start).Take(Type + 1).ToArray(), ","), Fields(UBound(Fields)))
+                    End If
+                Next
+            End If
+        Next
+
+        If Row_no >= 0 And Row_no < DataGridView1.RowCount Then
+            DataGridView1.CurrentCell = DataGridView1.Item(1, Row_no)
+        End If
+
+    End Sub
+
 End Class

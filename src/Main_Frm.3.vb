@@ -219,6 +219,11 @@ Partial Public Class Main_Frm
 
             From_Calendar = False
 
+            ' Timer1 runs from the start, so the first Start click pauses.
+            Player_Status = "Pause"
+            Start_Cmd.Image = My.Resources.Aqua_Pause
+            Start_Cmd_2.Image = My.Resources.Aqua_Pause
+
             DataGridView1.Focus()
             Rename_Btm.Enabled = True
             UpdateBtm.Enabled = True
@@ -663,6 +668,15 @@ Partial Public Class Main_Frm
     End Sub
 
 
+    Private Sub Rename_Btm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rename_Btm.Click
+        ' DataGridView1_CellEndEdit saves the new description, or puts back Cell_Text.
+        If DataGridView1.RowCount > 0 Then
+            Cell_Text = DataGridView1.CurrentRow.Cells(0).Value
+            DataGridView1.CurrentCell = DataGridView1.CurrentRow.Cells(0)
+            DataGridView1.BeginEdit(True)
+        End If
+    End Sub
+
     Private Sub DeleteBtm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteBtm.Click
 
 
@@ -751,6 +765,83 @@ Partial Public Class Main_Frm
         DateTimePicker2.Value = Now
         DateTimePicker3.Value = Now
         Calc_Datetime_SD()
+    End Sub
+
+    Sub Calc_Datetime()
+        ' The calendar's date with DateTimePicker1's time while From_Calendar, else the current row's
+        ' date and time.
+        If From_Calendar = True Then
+            Show_Span(MonthCalendar1.SelectionStart.Date + DateTimePicker1.Value.TimeOfDay, "Calendar date")
+        ElseIf DataGridView1.RowCount > 0 Then
+            Show_Span(CDate(DataGridView1.CurrentRow.Cells(1).Value & " " & DataGridView1.CurrentRow.Cells(2).Value), DataGridView1.CurrentRow.Cells(0).Value)
+        End If
+    End Sub
+
+    Sub Calc_Eventtime()
+        ' A yearly event "March, 14" comes next at its time this year if still ahead, else next year.
+        If DataGridView1.RowCount > 0 Then
+            Dim Parts() As String = Split(DataGridView1.CurrentRow.Cells(1).Value, ",")
+            Dim Month_No As Integer = Array.IndexOf(Globalization.CultureInfo.InvariantCulture.DateTimeFormat.MonthNames, Trim(Parts(0))) + 1
+            Dim Time_Of_Day As TimeSpan = CDate(DataGridView1.CurrentRow.Cells(2).Value).TimeOfDay
+
+            DateTwo = DateSerial(Now.Year, Month_No, CInt(Parts(1))) + Time_Of_Day
+            If DateTwo <= Now Then DateTwo = DateSerial(Now.Year + 1, Month_No, CInt(Parts(1))) + Time_Of_Day
+
+            Show_Span(DateTwo, DataGridView1.CurrentRow.Cells(0).Value)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows the span between now and Target: counting down before it, and once it has passed
+    ''' counting up when Continous_Tr_Str is "True", else stopping.
+    ''' </summary>
+    Sub Show_Span(ByVal Target As Date, ByVal Desc As String)
+        Dim Span As TimeSpan = Target - Now
+
+        If Span.Ticks >= 0 Then
+            Display_Str = Desc & " - time left"
+        ElseIf Continous_Tr_Str = "True" Then
+            Span = Span.Negate()
+            Display_Str = Desc & " - time since"
+        Else
+            Stop_Player()
+            Exit Sub
+        End If
+
+        ' Calc_Datetime_SD measures its totals to the same date.
+        DateOne = Target
+        Diff_Days = Span.Days
+        If Years_lbl.Visible Then
+            Years_lbl.Text = Diff_Days \ 365
+            Diff_Days = Diff_Days Mod 365
+        End If
+
+        Days_Lbl.Text = Diff_Days
+        Hours_Lbl.Text = Format(Span.Hours, "00")
+        Mins_Lbl.Text = Format(Span.Minutes, "00")
+        Secs_Lbl.Text = Format(Span.Seconds, "00")
+        MilSecs_Lbl.Text = Format(Span.Milliseconds, "000")
+        Ticker_Lbl.Text = Display_Str
+
+        ' Stop_Player and Nothing_Selected put back the idle colours.
+        Panel1.BackColor = Color.Black
+        For Each Lbl As Label In New Label() {Years_lbl, Days_Lbl, Hours_Lbl, Mins_Lbl, Secs_Lbl, MilSecs_Lbl, Label3}
+            Lbl.BackColor = Color.DeepPink
+        Next
+    End Sub
+
+    Sub Calc_Datetime_SD()
+        ' The totals are shown only while a date is tracked, so what Stop_Player clears stays clear.
+        If Timer1.Enabled = False Then Exit Sub
+
+        Dim Span As TimeSpan = DateOne - (DateTimePicker3.Value.Date + DateTimePicker2.Value.TimeOfDay)
+        If Span.Ticks < 0 Then Span = Span.Negate()
+
+        Total_Years_Lbl.Text = Format(Span.TotalDays / 365, "#,##0.00")
+        Total_Days_Lbl.Text = Format(Fix(Span.TotalDays), "#,##0")
+        Total_Hours_Lbl.Text = Format(Fix(Span.TotalHours), "#,##0")
+        Total_Mins_Lbl.Text = Format(Fix(Span.TotalMinutes), "#,##0")
+        Total_Secs_Lbl.Text = Format(Fix(Span.TotalSeconds), "#,##0")
     End Sub
 
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick

@@ -17,6 +17,13 @@ Partial Public Class Main_Frm
         End If
     End Sub
     '==========================================================
+    Private Sub ExitFullScreenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Panel11_MouseUp may join this handler more than once, so only a call made in full screen
+        ' leaves it.
+        If Full_Screen_Str = "True" Then
+            Full_Scr_Cmd_Click(Full_Scr_Cmd, AcceptButton)
+        End If
+    End Sub
     Private Sub UpdateToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem1.Click
         ' This reuses the button's handler, so the menu item and the button follow one code path.
         UpdateBtm_Click(UpdateBtm, AcceptButton)

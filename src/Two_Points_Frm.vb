@@ -32,6 +32,27 @@ Public Class Two_Points_Frm
         Call Calc_Datetime()
     End Sub
 
+    Sub Calc_Datetime()
+        ' Point1 is DateTimePicker1's date with DateTimePicker2's time, Point2 DateTimePicker3's date
+        ' with DateTimePicker4's time.
+        DateOne = DateTimePicker1.Value.Date + DateTimePicker2.Value.TimeOfDay
+        DateTwo = DateTimePicker3.Value.Date + DateTimePicker4.Value.TimeOfDay
+
+        Dim Span As TimeSpan = DateTwo - DateOne
+        If Span.Ticks < 0 Then Span = Span.Negate()
+
+        Dim Days_Count As Long = Span.Days
+        If Show_Years = True Then
+            Years_Lbl.Text = Days_Count \ 365
+            Days_Count = Days_Count Mod 365
+        End If
+
+        Days_Lbl.Text = Days_Count
+        Hours_Lbl.Text = Span.Hours
+        Mins_Lbl.Text = Span.Minutes
+        Secs_Lbl.Text = Span.Seconds
+    End Sub
+
     Private Sub Two_Points_Frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Each point spans two pickers: 1 and 3 show only the date and 2 and 4 only the time, so
         ' all four start from the current moment.
