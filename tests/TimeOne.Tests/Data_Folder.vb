@@ -1,0 +1,49 @@
+''' <summary>
+''' Gives each test a temporary data folder (Mono keeps Application.LocalUserAppDataPath under
+''' XDG_DATA_HOME) and a fresh Main_Frm default instance, shown as the program shows it.
+''' </summary>
+Public MustInherit Class Data_Folder
+    Implements IDisposable
+
+    Protected ReadOnly Root As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+
+    Protected Sub New()
+        IO.Directory.CreateDirectory(Root)
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", Root)
+    End Sub
+
+    Protected ReadOnly Property Data_Path As String
+        Get
+            Return Application.LocalUserAppDataPath
+        End Get
+    End Property
+
+    Protected Sub Write(ByVal Name As String, ByVal ParamArray Lines() As String)
+        IO.File.WriteAllLines(IO.Path.Combine(Data_Path, Name), Lines)
+    End Sub
+
+    Protected Function Read(ByVal Name As String) As String
+        Return IO.File.ReadAllText(IO.Path.Combine(Data_Path, Name))
+    End Function
+
+    Protected Function Open_Main() As TimeOne.Main_Frm
+        Dim Form As TimeOne.Main_Frm = TimeOne.My.MyProject.Forms.Main_Frm
+        Form.Show()
+        Application.DoEvents()
+        Return Form
+    End Function
+
+    ''' <summary>Lets the form's timers run for a while, as the message loop does.</summary>
+    Protected Sub Pump(Optional ByVal Milliseconds As Integer = 300)
+        Dim Until As Date = Now.AddMilliseconds(Milliseconds)
+        Do While Now < Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        TimeOne.My.MyProject.Forms.Main_Frm = Nothing
+        IO.Directory.Delete(Root, True)
+    End Sub
+End Class
