@@ -553,6 +553,58 @@ Partial Public Class Main_Frm
 
     End Sub
 
+    Private Sub SaveDate_Btm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveDate_Btm.Click
+
+        ' The calendar's date with DateTimePicker1's time, or with Use_Curr the moment now that
+        ' Timer2 keeps in DateTimePicker3 and DateTimePicker2.
+        Dim Day As Date = MonthCalendar1.SelectionRange.Start
+        Dim Time_Picker As DateTimePicker = DateTimePicker1
+        If Use_Curr = True Then
+            Day = DateTimePicker3.Value.Date
+            Time_Picker = DateTimePicker2
+        End If
+
+        Date_String = InputBox("Description:", "TimeOne")
+        If Date_String = "" Then
+            MsgBox("Please enter a description for this date!")
+            Exit Sub
+        End If
+
+        ' A date is written as UpdateBtm_Click writes it; a yearly event as "Month, day".
+        If Dates_Type = 0 Then
+            DataGridView1.Rows.Add(Date_String, CStr(Day), Time_Picker.Text)
+        Else
+            DataGridView1.Rows.Add(Date_String, Globalization.CultureInfo.InvariantCulture.DateTimeFormat.MonthNames(Day.Month - 1) & ", " & Day.Day, Time_Picker.Text)
+        End If
+        DateTreeView.Nodes.Item(CInt(Dates_Type)).Nodes.Add(Date_String)
+        DataGridView1.CurrentCell = DataGridView1.Item(1, DataGridView1.RowCount - 1)
+
+        If Dates_Type = 0 Then
+            Save_Date()
+        ElseIf Dates_Type = 1 Then
+            Save_Event()
+        End If
+
+        Timer6_counter = 0
+        Display_Lbl.Text = Date_String & " saved"
+        Display_Lbl.BackColor = SystemColors.Highlight
+        Timer6.Enabled = True
+
+        ' The new entry is tracked, and can be edited and deleted as on load.
+        From_Calendar = False
+        If Player_Status = "Start" Then Start_Cmd_Click(Start_Cmd, AcceptButton)
+        For Each Item In New Object() {Rename_Btm, UpdateBtm, DeleteBtm, DeleteToolStripButton, UpdateStripButton, DeleteToolStripMenuItem, UpdateToolStripMenuItem}
+            Item.Enabled = True
+        Next
+
+    End Sub
+
+    Private Sub Use_Curr_Btm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Use_Curr_Btm.Click
+        Use_Curr = True
+        SaveDate_Btm_Click(SaveDate_Btm, AcceptButton)
+        Use_Curr = False
+    End Sub
+
     Private Sub UpdateBtm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateBtm.Click
 
         If DataGridView1.RowCount > 0 Then
@@ -951,13 +1003,14 @@ Partial Public Class Main_Frm
             Else
                 If Dates_Type = 0 Then
                     Save_Date()
-                    ' The list is reloaded after saving so the grid and tree reflect the new text.
-                    Search_Date()
+                    ' The list is reloaded after saving so the grid and tree reflect the new text, once
+                    ' the grid has finished the edit that raised this event.
+                    BeginInvoke(New MethodInvoker(AddressOf Search_Date))
 
                 ElseIf Dates_Type = 1 Then
 
                     Save_Event()
-                    Search_Date()
+                    BeginInvoke(New MethodInvoker(AddressOf Search_Date))
 
                 End If
 

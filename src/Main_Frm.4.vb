@@ -57,6 +57,50 @@ Partial Public Class Main_Frm
         About_Frm.ShowDialog()
     End Sub
 
+    Private Sub SaveToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem1.Click, SaveToolStripButton.Click
+        SaveDate_Btm_Click(SaveDate_Btm, AcceptButton)
+    End Sub
+
+    Private Sub UseCurrentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UseCurrentToolStripMenuItem.Click
+        Use_Curr_Btm_Click(Use_Curr_Btm, AcceptButton)
+    End Sub
+
+    Private Sub RenameDateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RenameDateToolStripMenuItem.Click
+        Rename_Btm_Click(Rename_Btm, AcceptButton)
+    End Sub
+
+    Private Sub UpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem.Click, UpdateStripButton.Click
+        UpdateBtm_Click(UpdateBtm, AcceptButton)
+    End Sub
+
+    Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem.Click, DeleteToolStripButton.Click
+        DeleteBtm_Click(DeleteBtm, AcceptButton)
+    End Sub
+
+    Private Sub DateTreeView_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles DateTreeView.AfterSelect
+        ' Search_Date refills the tree, which selects again; From_TreeView keeps that out.
+        If From_TreeView = True Then Exit Sub
+
+        ' A root node is a list; an entry's node sits under its list at its row's index.
+        Dim List_Index As Integer = If(e.Node.Parent Is Nothing, e.Node.Index, e.Node.Parent.Index)
+        Dim Entry_Index As Integer = If(e.Node.Parent Is Nothing, -1, e.Node.Index)
+
+        From_TreeView = True
+        If List_Index <> Dates_Type Then
+            Dates_Type = List_Index
+            Row_no = Entry_Index
+            DataGridView1.Rows.Clear()
+            Search_Date()
+
+            ' Timer6's last tick names the list in Display_Lbl.
+            Timer6_counter = 8
+            Timer6_Tick(Timer6, AcceptButton)
+        ElseIf Entry_Index >= 0 Then
+            DataGridView1.CurrentCell = DataGridView1.Item(1, Entry_Index)
+        End If
+        From_TreeView = False
+    End Sub
+
     Private Sub Timer10_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer10.Tick
         ' With the counter starting at 0, the first three ticks raise it to 3 and the fourth hides
         ' the button. The counter then stays at 3, so every later tick hides it again.

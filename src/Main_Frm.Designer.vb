@@ -549,6 +549,7 @@ Partial Class Main_Frm
         Me.DataGridView1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.DataGridView1.ColumnHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.[Single]
         Me.DataGridView1.ColumnHeadersHeight = 20
+        Me.DataGridView1.ContextMenuStrip = Me.ContextMenuStrip2
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Saved_Desc, Me.Saved_Date, Me.Saved_Time, Me.CountUpDown})
         Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView1.GridColor = System.Drawing.SystemColors.HighlightText

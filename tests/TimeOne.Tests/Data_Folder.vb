@@ -1,3 +1,6 @@
+' The program's forms share one display and its default instances, so tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Gives each test a temporary data folder (Mono keeps Application.LocalUserAppDataPath under
 ''' XDG_DATA_HOME) and a fresh Main_Frm default instance, shown as the program shows it.
@@ -41,6 +44,33 @@ Public MustInherit Class Data_Folder
             Threading.Thread.Sleep(10)
         Loop
     End Sub
+
+    ''' <summary>
+    ''' Runs Action and answers the first modal dialog it opens, as a user would: types Text into its
+    ''' text box, if it has one, and clicks OK. Returns the dialog's caption, or Nothing if none opened.
+    ''' </summary>
+    Protected Function Answer(ByVal Text As String, ByVal Action As Action) As String
+        Dim Caption As String = Nothing
+        Dim Watch As New Timer With {.Interval = 50}
+        AddHandler Watch.Tick,
+            Sub()
+                For Each Dialog As Form In Application.OpenForms
+                    If Dialog.Modal Then
+                        Watch.Stop()
+                        Caption = Dialog.Text
+                        For Each Box In Dialog.Controls.OfType(Of TextBox)()
+                            Box.Text = Text
+                        Next
+                        Dialog.Controls.OfType(Of Button)().First(Function(B) B.Text = "OK").PerformClick()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        Watch.Start()
+        Action()
+        Watch.Dispose()
+        Return Caption
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         TimeOne.My.MyProject.Forms.Main_Frm = Nothing
