@@ -258,4 +258,29 @@ Partial Public Class Main_Frm
         Help_Frm.Show()
     End Sub
 
+    Private Sub Start_Cmd_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Start_Cmd_2.Click
+        Start_Cmd_Click(Start_Cmd, AcceptButton)
+    End Sub
+
+    Private Sub Stop_Cmd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Stop_Cmd.Click, Stop_Cmd_2.Click
+        Stop_Player()
+    End Sub
+
+    Private Sub Next_Cmd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Next_Cmd.Click, Next_Cmd_2.Click
+        DataGridView1.CurrentCell = DataGridView1.Item(1, DataGridView1.CurrentRow.Index + 1)
+    End Sub
+
+    Private Sub Previous_Cmd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Previous_Cmd.Click, Previous_Cmd_2.Click
+        DataGridView1.CurrentCell = DataGridView1.Item(1, DataGridView1.CurrentRow.Index - 1)
+    End Sub
+
+    Private Sub DataGridView1_CurrentCellChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView1.CurrentCellChanged
+        ' Next is there while a row follows the current one, Previous while one comes before it.
+        Dim Row As Integer = If(DataGridView1.CurrentRow Is Nothing, -1, DataGridView1.CurrentRow.Index)
+        Next_Cmd.Enabled = Row >= 0 And Row < DataGridView1.RowCount - 1
+        Next_Cmd_2.Enabled = Next_Cmd.Enabled
+        Previous_Cmd.Enabled = Row > 0
+        Previous_Cmd_2.Enabled = Previous_Cmd.Enabled
+    End Sub
+
 End Class
