@@ -872,7 +872,8 @@ Partial Public Class Main_Frm
         Hours_Lbl.Text = Format(Span.Hours, "00")
         Mins_Lbl.Text = Format(Span.Minutes, "00")
         Secs_Lbl.Text = Format(Span.Seconds, "00")
-        MilSecs_Lbl.Text = Format(Span.Milliseconds, "000")
+        ' Two digits fill the label in every view.
+        MilSecs_Lbl.Text = Format(Span.Milliseconds \ 10, "00")
         Ticker_Lbl.Text = Display_Str
 
         ' Stop_Player and Nothing_Selected put back the idle colours.

@@ -283,4 +283,95 @@ Partial Public Class Main_Frm
         Previous_Cmd_2.Enabled = Previous_Cmd.Enabled
     End Sub
 
+    Private Sub CompactModeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompactModeToolStripMenuItem.Click
+        If View_Mode_Status = "O" Then View_Mode_Cmd_Click(View_Mode_Cmd, AcceptButton)
+    End Sub
+
+    Private Sub FullModeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullModeToolStripMenuItem.Click
+        If View_Mode_Status = "C" Then View_Mode_Cmd_Click(View_Mode_Cmd, AcceptButton)
+    End Sub
+
+    Private Sub View_Mode_Cmd_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles View_Mode_Cmd_2.Click
+        View_Mode_Cmd_Click(View_Mode_Cmd, AcceptButton)
+    End Sub
+
+    Private Sub FullScreenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullScreenToolStripMenuItem.Click, Full_Scr_Cmd_2.Click
+        Full_Scr_Cmd_Click(Full_Scr_Cmd, AcceptButton)
+    End Sub
+
+    Private Sub MinimizeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MinimizeToolStripMenuItem.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    Private Sub ContextMenuStrip1_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
+        ' "Exit Full Screen" is offered only in full screen.
+        e.Cancel = Full_Screen_Str <> "True"
+    End Sub
+
+    Private Sub Full_Scr_Cmd_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Full_Scr_Cmd.MouseHover, Full_Scr_Cmd_2.MouseHover
+        If Full_Screen_Str = "True" Then
+            ToolTip1.SetToolTip(sender, "Exit Full Screen")
+        Else
+            ToolTip1.SetToolTip(sender, "Full Screen")
+        End If
+    End Sub
+
+    Private Sub View_Mode_Cmd_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles View_Mode_Cmd.MouseHover, View_Mode_Cmd_2.MouseHover
+        If View_Mode_Status = "O" Then
+            ToolTip1.SetToolTip(sender, "Compact Mode")
+        Else
+            ToolTip1.SetToolTip(sender, "Full Mode")
+        End If
+    End Sub
+
+    Private Sub Panel1_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel1.MouseHover, Panel1.MouseMove, Panel2.MouseMove, Panel4.MouseMove, Panel9.MouseMove, Panel11.MouseMove
+        ' Brings back what Timer3, Timer8, Timer9 and Timer10 hide, and in the compact view and full
+        ' screen starts their count again.
+        View_Mode_Cmd.Visible = True
+        Full_Scr_Cmd.Visible = True
+        View_Mode_Cmd_2.Visible = True
+        Full_Scr_Cmd_2.Visible = True
+        If Full_Screen_Str = "True" Or View_Mode_Status = "C" Then
+            Timer3_counter = 0
+            Timer3.Enabled = True
+        End If
+
+        If Full_Screen_Str = "True" Then
+            Zoom_Btm.Visible = True
+            Timer10_counter = 0
+            Timer10.Enabled = True
+            ' Zoom_Btm_Click hides the button bar while zoomed in.
+            If Zoom_Str = "Out" Then
+                Panel9.Visible = True
+                Timer9_counter = 0
+                Timer9.Enabled = True
+            End If
+        ElseIf View_Mode_Status = "C" Then
+            ' The compact window grows to show the button bar below the display.
+            Me.Height = Panel9.Top + Panel9.Height + MenuStrip.Height
+            Timer8_counter = 0
+            Timer8.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Timer8_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer8.Tick
+        ' The compact window shrinks back to the display on the fourth tick.
+        If Timer8_counter = 3 Then
+            Me.Height = Panel1.Height + MenuStrip.Height
+            Timer8.Enabled = False
+        Else
+            Timer8_counter = Timer8_counter + 1
+        End If
+    End Sub
+
+    Private Sub Timer9_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer9.Tick
+        ' In full screen the button bar hides on the fourth tick without mouse movement.
+        If Timer9_counter = 3 Then
+            Panel9.Visible = False
+            Timer9.Enabled = False
+        Else
+            Timer9_counter = Timer9_counter + 1
+        End If
+    End Sub
+
 End Class

@@ -72,6 +72,11 @@ Public MustInherit Class Data_Folder
         Return Caption
     End Function
 
+    ''' <summary>Raises a control's or timer's event as Windows Forms does, through its protected On... method.</summary>
+    Protected Sub Raise(ByVal Target As Object, ByVal Method As String, ByVal Args As EventArgs)
+        Target.GetType().GetMethod(Method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {Args})
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         TimeOne.My.MyProject.Forms.Main_Frm = Nothing
         IO.Directory.Delete(Root, True)
