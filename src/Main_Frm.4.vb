@@ -101,6 +101,14 @@ Partial Public Class Main_Frm
         From_TreeView = False
     End Sub
 
+    Private Sub OptionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem.Click
+        Options_Frm.ShowDialog()
+    End Sub
+
+    Private Sub TwoPointsDifferenceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TwoPointsDifferenceToolStripMenuItem.Click
+        Two_Points_Frm.ShowDialog()
+    End Sub
+
     Private Sub Timer10_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer10.Tick
         ' With the counter starting at 0, the first three ticks raise it to 3 and the fourth hides
         ' the button. The counter then stays at 3, so every later tick hides it again.

@@ -56,10 +56,10 @@ Public Class Two_Points_Frm
     Private Sub Two_Points_Frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Each point spans two pickers: 1 and 3 show only the date and 2 and 4 only the time, so
         ' all four start from the current moment.
-        DateTimePicker1.Text = Now 'Load current time values
-        DateTimePicker2.Text = Now
-        DateTimePicker3.Text = Now
-        DateTimePicker4.Text = Now
+        DateTimePicker1.Value = Now 'Load current time values
+        DateTimePicker2.Value = Now
+        DateTimePicker3.Value = Now
+        DateTimePicker4.Value = Now
 
 
         ' This mirrors Show_Years_Chk_CheckedChanged; keep both in step so the flag and year

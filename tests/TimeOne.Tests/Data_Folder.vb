@@ -46,30 +46,41 @@ Public MustInherit Class Data_Folder
     End Sub
 
     ''' <summary>
-    ''' Runs Action and answers the first modal dialog it opens, as a user would: types Text into its
-    ''' text box, if it has one, and clicks OK. Returns the dialog's caption, or Nothing if none opened.
+    ''' Runs Action and hands the first modal dialog it opens to Handle, which must close it. Returns
+    ''' the dialog's caption, or Nothing if none opened.
     ''' </summary>
-    Protected Function Answer(ByVal Text As String, ByVal Action As Action) As String
+    Protected Function On_Dialog(ByVal Handle As Action(Of Form), ByVal Action As Action) As String
         Dim Caption As String = Nothing
         Dim Watch As New Timer With {.Interval = 50}
         AddHandler Watch.Tick,
             Sub()
-                For Each Dialog As Form In Application.OpenForms
-                    If Dialog.Modal Then
-                        Watch.Stop()
-                        Caption = Dialog.Text
-                        For Each Box In Dialog.Controls.OfType(Of TextBox)()
-                            Box.Text = Text
-                        Next
-                        Dialog.Controls.OfType(Of Button)().First(Function(B) B.Text = "OK").PerformClick()
-                        Exit For
-                    End If
-                Next
+                Dim Dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(F) F.Modal AndAlso F.IsHandleCreated)
+                If Dialog IsNot Nothing Then
+                    Watch.Stop()
+                    Caption = Dialog.Text
+                    Handle(Dialog)
+                End If
             End Sub
         Watch.Start()
         Action()
         Watch.Dispose()
         Return Caption
+    End Function
+
+    ''' <summary>Clicks the dialog's button that reads Text, as a user would.</summary>
+    Protected Sub Click(ByVal Dialog As Form, ByVal Text As String)
+        Dialog.Controls.OfType(Of Button)().First(Function(B) B.Text.Replace("&", "") = Text).PerformClick()
+    End Sub
+
+    ''' <summary>Runs Action and answers the dialog it opens: types Text into its text box and clicks OK.</summary>
+    Protected Function Answer(ByVal Text As String, ByVal Action As Action) As String
+        Return On_Dialog(
+            Sub(Dialog)
+                For Each Box In Dialog.Controls.OfType(Of TextBox)()
+                    Box.Text = Text
+                Next
+                Click(Dialog, "OK")
+            End Sub, Action)
     End Function
 
     ''' <summary>Raises a control's or timer's event as Windows Forms does, through its protected On... method.</summary>
