@@ -12,23 +12,22 @@ Public Class Tools_Tests
         Write("Settings.txt", "True,False,False,-1,O,True,0")
         Dim Form = Open_Main()
 
-        On_Dialog(
-            Sub(Dialog)
-                Dim Options = DirectCast(Dialog, TimeOne.Options_Frm)
-                Options.Continous_Tr_Chk.Checked = False
-                Options.StartUp_Chk.Checked = True
-                Click(Dialog, "Cancel")
-            End Sub, Sub() Form.OptionsToolStripMenuItem.PerformClick())
+        ' Unticks Continuous Tracking, ticks Run at start up, and closes the dialog with Button.
+        Dim Choose =
+            Sub(Button As String)
+                On_Dialog(
+                    Sub(Dialog)
+                        Dim Options = DirectCast(Dialog, TimeOne.Options_Frm)
+                        Options.Continous_Tr_Chk.Checked = False
+                        Options.StartUp_Chk.Checked = True
+                        Click(Dialog, Button)
+                    End Sub, Sub() Form.OptionsToolStripMenuItem.PerformClick())
+            End Sub
+
+        Choose("Cancel")
         Assert.Equal("True,False,False,-1,O,True,0", Read("Settings.txt").Trim())
 
-        On_Dialog(
-            Sub(Dialog)
-                Dim Options = DirectCast(Dialog, TimeOne.Options_Frm)
-                Options.Continous_Tr_Chk.Checked = False
-                Options.StartUp_Chk.Checked = True
-                Click(Dialog, "Ok")
-            End Sub, Sub() Form.OptionsToolStripMenuItem.PerformClick())
-
+        Choose("Ok")
         Assert.StartsWith("False,False,True,", Read("Settings.txt"))
         Dim Run = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
         Assert.Equal(Application.ExecutablePath, Run.GetValue("MyApp"))
