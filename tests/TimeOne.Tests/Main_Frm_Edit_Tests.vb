@@ -9,7 +9,7 @@ Public Class Main_Frm_Edit_Tests
 
         Answer("Holiday", Sub() Form.SaveDate_Btm.PerformClick())
 
-        Assert.StartsWith("Holiday," & CStr(#5/1/2031#) & ",", Read("SD.txt").TrimStart(ChrW(&HFEFF)))
+        Assert.StartsWith("Holiday," & CStr(#5/1/2031#) & ",", Read("SD.txt"))
         Assert.Equal("Holiday", Form.DateTreeView.Nodes(0).Nodes(0).Text)
         Assert.True(Form.Timer1.Enabled)
         Assert.True(Form.DeleteBtm.Enabled)
@@ -23,7 +23,7 @@ Public Class Main_Frm_Edit_Tests
 
         Answer("Pi day", Sub() Form.SaveToolStripMenuItem1.PerformClick())
 
-        Assert.StartsWith("Pi day,March, 14,", Read("MD.txt").TrimStart(ChrW(&HFEFF)))
+        Assert.StartsWith("Pi day,March, 14,", Read("MD.txt"))
         Assert.Equal("Pi day", Form.DateTreeView.Nodes(1).Nodes(0).Text)
     End Sub
 
@@ -34,7 +34,7 @@ Public Class Main_Frm_Edit_Tests
 
         Answer("Now", Sub() Form.Use_Curr_Btm.PerformClick())
 
-        Dim Saved = Read("SD.txt").TrimStart(ChrW(&HFEFF)).Split(","c)
+        Dim Saved = Read("SD.txt").Split(","c)
         Assert.Equal("Now", Saved(0))
         Assert.InRange(CDate(Saved(1) & " " & Saved(2)), Now.AddSeconds(-5), Now)
         Assert.False(Form.Use_Curr)
@@ -74,7 +74,7 @@ Public Class Main_Frm_Edit_Tests
 
         Form.UpdateStripButton.PerformClick()
 
-        Assert.StartsWith("Trip," & CStr(#1/2/2032#) & ",", Read("SD.txt").TrimStart(ChrW(&HFEFF)))
+        Assert.StartsWith("Trip," & CStr(#1/2/2032#) & ",", Read("SD.txt"))
     End Sub
 
     <Fact>
@@ -84,7 +84,7 @@ Public Class Main_Frm_Edit_Tests
 
         Form.DeleteToolStripButton.PerformClick()
 
-        Assert.Equal("Landing,7/20/1969,8:17:00 PM", Read("SD.txt").TrimStart(ChrW(&HFEFF)).Trim())
+        Assert.Equal("Landing,7/20/1969,8:17:00 PM", Read("SD.txt").Trim())
         Assert.Equal(1, Form.DateTreeView.Nodes(0).Nodes.Count)
     End Sub
 
