@@ -55,11 +55,12 @@ Public Class Two_Points_Frm
 
     Private Sub Two_Points_Frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Each point spans two pickers: 1 and 3 show only the date and 2 and 4 only the time, so
-        ' all four start from the current moment.
-        DateTimePicker1.Value = Now 'Load current time values
-        DateTimePicker2.Value = Now
-        DateTimePicker3.Value = Now
-        DateTimePicker4.Value = Now
+        ' all four start from the current moment, to the whole second as the pickers show it.
+        Dim Moment As Date = CDate(Now.ToString())
+        DateTimePicker1.Value = Moment 'Load current time values
+        DateTimePicker2.Value = Moment
+        DateTimePicker3.Value = Moment
+        DateTimePicker4.Value = Moment
 
 
         ' This mirrors Show_Years_Chk_CheckedChanged; keep both in step so the flag and year

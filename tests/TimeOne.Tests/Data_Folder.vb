@@ -46,15 +46,15 @@ Public MustInherit Class Data_Folder
     End Sub
 
     ''' <summary>
-    ''' Runs Action and hands the first modal dialog it opens to Handle, which must close it. Returns
-    ''' the dialog's caption, or Nothing if none opened.
+    ''' Runs Action and hands the modal dialog it opens (the newest, where one opens another) to
+    ''' Handle, which must close it. Returns the dialog's caption, or Nothing if none opened.
     ''' </summary>
     Protected Function On_Dialog(ByVal Handle As Action(Of Form), ByVal Action As Action) As String
         Dim Caption As String = Nothing
         Dim Watch As New Timer With {.Interval = 50}
         AddHandler Watch.Tick,
             Sub()
-                Dim Dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(F) F.Modal AndAlso F.IsHandleCreated)
+                Dim Dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(F) F.Modal AndAlso F.IsHandleCreated)
                 If Dialog IsNot Nothing Then
                     Watch.Stop()
                     Caption = Dialog.Text

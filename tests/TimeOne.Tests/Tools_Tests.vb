@@ -34,22 +34,41 @@ Public Class Tools_Tests
     End Sub
 
     <Fact>
-    Public Sub Two_Points_Difference_shows_the_span_between_its_points()
+    Public Sub Two_Points_Difference_shows_the_span_from_the_point_it_opens_with()
         Dim Form = Open_Main()
         Dim Shown As String = Nothing
 
+        ' Point1 stays as the tool opens; only Point2 is set, a day and two hours past Point1's shown time.
         On_Dialog(
             Sub(Dialog)
                 Dim Tool = DirectCast(Dialog, TimeOne.Two_Points_Frm)
-                Tool.DateTimePicker1.Value = #1/1/2030 10:00:00 PM#
-                Tool.DateTimePicker2.Value = #1/1/2030 10:00:00 PM#
-                Tool.DateTimePicker3.Value = #1/3/2030 12:03:04 AM#
-                Tool.DateTimePicker4.Value = #1/3/2030 12:03:04 AM#
+                Dim Point1 As Date = Tool.DateTimePicker1.Value.Date + Tool.DateTimePicker2.Value.TimeOfDay
+                Dim Point2 As Date = New Date(Point1.Year, Point1.Month, Point1.Day, Point1.Hour, Point1.Minute, Point1.Second).AddHours(26)
+                Tool.DateTimePicker3.Value = Point2
+                Tool.DateTimePicker4.Value = Point2
                 Pump(100)
                 Shown = String.Join(" ", Tool.Days_Lbl.Text, Tool.Hours_Lbl.Text, Tool.Mins_Lbl.Text, Tool.Secs_Lbl.Text)
                 Click(Dialog, "Ok")
             End Sub, Sub() Form.TwoPointsDifferenceToolStripMenuItem.PerformClick())
 
-        Assert.Equal("1 2 3 4", Shown)
+        Assert.Equal("1 2 0 0", Shown)
+    End Sub
+
+    <Fact>
+    Public Sub F1_shows_Help_and_About_opens_the_licence()
+        Dim Form = Open_Main()
+        ' F1 as the keyboard sends it: a key-down message that the form hands to its menu's shortcuts.
+        Form.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Form, {Message.Create(Form.Handle, &H100, New IntPtr(Keys.F1), IntPtr.Zero), Keys.F1})
+        Dim Help = Application.OpenForms.OfType(Of TimeOne.Help_Frm)().Single()
+        Assert.StartsWith("TimeOne counts down to a saved date", Help.RichTextBox1.Text)
+        Help.Close()
+
+        Dim Licence As String = Nothing
+        On_Dialog(
+            Sub(About)
+                Licence = On_Dialog(Sub(Dialog) Click(Dialog, "Ok"), Sub() Raise(DirectCast(About, TimeOne.About_Frm).Label1, "OnClick", EventArgs.Empty))
+                Click(About, "Ok")
+            End Sub, Sub() Form.AboutToolStripMenuItem.PerformClick())
+        Assert.Equal("License Agreement", Licence)
     End Sub
 End Class
