@@ -83,9 +83,12 @@ Public MustInherit Class Data_Folder
             End Sub, Action)
     End Function
 
-    ''' <summary>Raises a control's or timer's event as Windows Forms does, through its protected On... method.</summary>
-    Protected Sub Raise(ByVal Target As Object, ByVal Method As String, ByVal Args As EventArgs)
-        Target.GetType().GetMethod(Method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, {Args})
+    ''' <summary>
+    ''' Raises a control's or timer's event as Windows Forms does, through its protected On... method,
+    ''' or hands a form a key through its protected ProcessCmdKey.
+    ''' </summary>
+    Protected Sub Raise(ByVal Target As Object, ByVal Method As String, ByVal ParamArray Args() As Object)
+        Target.GetType().GetMethod(Method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, Args)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -58,7 +58,7 @@ Public Class Tools_Tests
     Public Sub F1_shows_Help_and_About_opens_the_licence()
         Dim Form = Open_Main()
         ' F1 as the keyboard sends it: a key-down message that the form hands to its menu's shortcuts.
-        Form.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Form, {Message.Create(Form.Handle, &H100, New IntPtr(Keys.F1), IntPtr.Zero), Keys.F1})
+        Raise(Form, "ProcessCmdKey", Message.Create(Form.Handle, &H100, New IntPtr(Keys.F1), IntPtr.Zero), Keys.F1)
         Dim Help = Application.OpenForms.OfType(Of TimeOne.Help_Frm)().Single()
         Assert.StartsWith("TimeOne counts down to a saved date", Help.RichTextBox1.Text)
         Help.Close()
