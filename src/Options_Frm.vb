@@ -35,6 +35,7 @@ Public Class Options_Frm
             ' The False argument makes deletion a no-op when the value does not exist.
             rkApp.DeleteValue("MyApp", False)
         End If
+        rkApp.Close()
 
         Save_Settings()
 
@@ -74,28 +75,25 @@ MyErrorHandler:
         'Create an instance of StreamWriter to write text to a file.
         '********************************************************************
         Dim sw As StreamWriter = New StreamWriter( _
-            Application.LocalUserAppDataPath & "\Settings.txt")
+            Directory & "\Settings.txt")
 
         ' Field order is continuous, show years, start up, row index, view mode, topmost, dates
         ' type. Search_Settings reads fields 0, 1, 2 and 5.
         If Main_Frm.DataGridView1.RowCount > 0 Then
-            If Main_Frm.DataGridView1.CurrentRow.Cells(1).Value <> "" Then
-                sw.WriteLine(Main_Frm.Continous_Tr_Str & "," _
-                             & Main_Frm.Show_Years_Str & "," _
-                             & Main_Frm.Start_Up_Str & "," _
-                             & Main_Frm.DataGridView1.CurrentRow.Index & "," _
-                             & Main_Frm.View_Mode_Status & "," _
-                             & Main_Frm.Topmost_Str & "," _
-                             & Main_Frm.Dates_Type)
-            End If
+            ' The row index is 0 when the current row's date is empty, as in Main_Frm.Save_Settings.
+            sw.WriteLine(Main_Frm.Continous_Tr_Str & "," _
+                         & Main_Frm.Show_Years_Str & "," _
+                         & Main_Frm.Start_Up_Str & "," _
+                         & IIf(Main_Frm.DataGridView1.CurrentRow.Cells(1).Value <> "", Main_Frm.DataGridView1.CurrentRow.Index, 0) & "," _
+                         & Main_Frm.View_Mode_Status & "," _
+                         & Main_Frm.Topmost_Str & "," _
+                         & Main_Frm.Dates_Type)
         Else
             ' A row index of -1 means the grid has no rows.
             sw.WriteLine(Main_Frm.Continous_Tr_Str & "," _
                          & Main_Frm.Show_Years_Str & "," _
                          & Main_Frm.Start_Up_Str & "," _
                          & -1 & "," _
-                         & "" & "," _
-                         & Main_Frm.View_Mode_Status & "," _
                          & Main_Frm.View_Mode_Status & "," _
                          & Main_Frm.Topmost_Str & "," _
                          & Main_Frm.Dates_Type
@@ -111,7 +109,6 @@ MyErrorHandler:
 
 
 MyErrorHandler:
-        Resume Next                                  'Go to the next Line of Code
         MsgBox(Err.Description)
 
     End Function

@@ -28,9 +28,15 @@ Public Class Tools_Tests
         Assert.Equal("True,False,False,-1,O,True,0", Read("Settings.txt").Trim())
 
         Choose("Ok")
-        Assert.StartsWith("False,False,True,", Read("Settings.txt"))
+        Assert.Equal("False,False,True,-1,O,True,0", Read("Settings.txt").Trim())
         Dim Run = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
         Assert.Equal(Application.ExecutablePath, Run.GetValue("MyApp"))
+
+        ' A current row with no date still saves the settings, with row 0.
+        Write("SD.txt", "Trip,,10:00:00 AM")
+        Form.Search_Date()
+        Choose("Ok")
+        Assert.Equal("False,False,True,0,O,True,0", Read("Settings.txt").Trim())
     End Sub
 
     <Fact>
