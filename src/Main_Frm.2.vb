@@ -129,9 +129,7 @@ Partial Public Class Main_Frm
         Exit Sub
 
 100:
-        ' Any error here goes on at the statement after the one that failed, so a failed save does
-        ' not stop the program.
-        Resume Next
+        ' An error ends the save with its message, so a failed save does not stop the program.
         MsgBox(Err.Description)
 
 200:

@@ -10,6 +10,7 @@ Partial Public Class Main_Frm
             ' whole form once full screen is on.
             ContextMenuStrip = ContextMenuStrip1
             If e.Button = Windows.Forms.MouseButtons.Right Then
+                RemoveHandler ExitFullScreenToolStripMenuItem.Click, AddressOf ExitFullScreenToolStripMenuItem_Click
                 AddHandler ExitFullScreenToolStripMenuItem.Click, AddressOf ExitFullScreenToolStripMenuItem_Click
             End If
         Else
@@ -18,8 +19,7 @@ Partial Public Class Main_Frm
     End Sub
     '==========================================================
     Private Sub ExitFullScreenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' Panel11_MouseUp may join this handler more than once, so only a call made in full screen
-        ' leaves it.
+        ' The form keeps this menu after full screen ends, so only a call made in full screen leaves it.
         If Full_Screen_Str = "True" Then
             Full_Scr_Cmd_Click(Full_Scr_Cmd, AcceptButton)
         End If
