@@ -24,12 +24,12 @@ Partial Public Class Main_Frm
             Full_Scr_Cmd_Click(Full_Scr_Cmd, AcceptButton)
         End If
     End Sub
-    Private Sub UpdateToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem1.Click
+    Private Sub UpdateToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem1.Click, UpdateToolStripMenuItem.Click, UpdateStripButton.Click
         ' This reuses the button's handler, so the menu item and the button follow one code path.
         UpdateBtm_Click(UpdateBtm, AcceptButton)
     End Sub
 
-    Private Sub RenameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RenameToolStripMenuItem.Click
+    Private Sub RenameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RenameToolStripMenuItem.Click, RenameDateToolStripMenuItem.Click
         Rename_Btm_Click(Rename_Btm, AcceptButton)
     End Sub
 
@@ -63,14 +63,6 @@ Partial Public Class Main_Frm
 
     Private Sub UseCurrentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UseCurrentToolStripMenuItem.Click
         Use_Curr_Btm_Click(Use_Curr_Btm, AcceptButton)
-    End Sub
-
-    Private Sub RenameDateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RenameDateToolStripMenuItem.Click
-        Rename_Btm_Click(Rename_Btm, AcceptButton)
-    End Sub
-
-    Private Sub UpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem.Click, UpdateStripButton.Click
-        UpdateBtm_Click(UpdateBtm, AcceptButton)
     End Sub
 
     Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem.Click, DeleteToolStripButton.Click
