@@ -125,10 +125,9 @@ Partial Public Class Main_Frm
             Panel3.Left = (Me.Width / 2) - (Panel3.Width / 2)
             Panel3.Top = (Me.Height / 2) - (Panel3.Height / 2)
             Dim Zoom_Font_, Zoom_Label_Font_ As Font
-            ' If no installed family has this name, the Font constructor falls back to a default
-            ' family. The size is in points.
-            Zoom_Font_ = New Font("Zoom_Font", 55)
-            Zoom_Label_Font_ = New Font("Zoom_Label_Font", 12)
+            ' The labels keep the designer's family at a larger size, in points.
+            Zoom_Font_ = New Font("Microsoft Sans Serif", 55)
+            Zoom_Label_Font_ = New Font("Microsoft Sans Serif", 12)
             Days_Lbl.Width = 250
             Days_Lbl.Height = 125
             Days_Lbl.Left = 27
@@ -194,8 +193,8 @@ Partial Public Class Main_Frm
             Panel3.Left = (Me.Width / 2) - (Panel3.Width / 2)
             Panel3.Top = (Me.Height / 2) - (Panel3.Height / 2)
             Dim Zoom_Font_, Zoom_Label_Font_ As Font
-            Zoom_Font_ = New Font("Zoom_Font", 12)
-            Zoom_Label_Font_ = New Font("Zoom_Label_Font", 8.25)
+            Zoom_Font_ = New Font("Microsoft Sans Serif", 12)
+            Zoom_Label_Font_ = New Font("Microsoft Sans Serif", 8.25)
             Days_Lbl.Width = 64
             Days_Lbl.Height = 20
             Days_Lbl.Left = 13
