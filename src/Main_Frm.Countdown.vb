@@ -161,7 +161,7 @@ Partial Public Class Main_Frm
 
     End Sub
 
-    Private Sub MDIParent1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Main_Frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         ' The designer layout must be recorded before anything changes it. Leaving full screen and
@@ -899,17 +899,17 @@ Partial Public Class Main_Frm
 
     Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
 
-        Dim string_length As Integer, starting_pos
+        Dim string_length As Integer, shown_text
         string_length = Len(Display_Str)
         ' Mid returns the first Display_Index characters, so each tick reveals one more character.
         ' For "ABC" the label shows "", "A", "AB" and "ABC", and the timer stops on the tick where
         ' the index equals the length. An empty Display_Str stops it on the first tick with the
         ' label blank.
-        starting_pos = Mid(Display_Str, 1, Display_Index)
+        shown_text = Mid(Display_Str, 1, Display_Index)
         ' The full string is still written on the stopping tick because the label is assigned
         ' after this check.
         If Display_Index = string_length Then Timer4.Enabled = False
-        Ticker_Lbl.Text = starting_pos
+        Ticker_Lbl.Text = shown_text
         Display_Index = Display_Index + 1
 
     End Sub

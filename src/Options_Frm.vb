@@ -119,7 +119,7 @@ MyErrorHandler:
 
     End Sub
 
-    Private Sub Settings_Frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Options_Frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Search_Settings()
 
@@ -210,7 +210,7 @@ MyErrorHandler:
     ''' <summary>
     ''' Main_Frm is updated as soon as the box changes, so Cancel does not undo it.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TopMost_Chk.CheckedChanged
+    Private Sub TopMost_Chk_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TopMost_Chk.CheckedChanged
         If TopMost_Chk.Checked Then
             Main_Frm.Topmost_Str = "True"
         ElseIf Not TopMost_Chk.Checked Then
