@@ -54,8 +54,9 @@ Public Class Main_Frm_Edit_Tests
     <Fact>
     Public Sub Rename_reaches_the_file()
         Write("SD.txt", "Trip,12/20/2030,3:00:00 PM", "Landing,7/20/1969,8:17:00 PM")
+        Write("MD.txt", "Birthday,March, 14,9:00:00 AM")
         Dim Form = Open_Main()
-        Form.DataGridView1.CurrentCell = Form.DataGridView1.Item(1, 1)
+        Form.DateTreeView.SelectedNode = Form.DateTreeView.Nodes(0).Nodes(1)
 
         Form.RenameDateToolStripMenuItem.PerformClick()
         Form.DataGridView1.EditingControl.Text = "Moon landing"
@@ -64,6 +65,13 @@ Public Class Main_Frm_Edit_Tests
 
         Assert.Contains("Moon landing,7/20/1969,", Read("SD.txt"))
         Assert.Equal("Moon landing", Form.DateTreeView.Nodes(0).Nodes(1).Text)
+        ' Refilling the tree after the rename is no choice of the other list.
+        Assert.Equal({"Trip", "Moon landing"}, Form.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(Row) CStr(Row.Cells(0).Value)))
+        Assert.Equal(1, Form.DataGridView1.CurrentRow.Index)
+        Assert.Equal(1, Form.DateTreeView.Nodes(1).Nodes.Count)
+
+        Form.DateTreeView.SelectedNode = Form.DateTreeView.Nodes(1)
+        Assert.Equal("Birthday", Form.DataGridView1.CurrentRow.Cells(0).Value)
     End Sub
 
     <Fact>
