@@ -742,6 +742,8 @@ Partial Public Class Main_Frm
 
         If DataGridView1.RowCount > 0 Then
 
+            ' Removing the chosen node selects another; From_TreeView keeps that from choosing a list.
+            From_TreeView = True
             If Dates_Type = 0 Then
 
                 ' Each tree child node has the same index as its grid row. Root node 0 holds dates
@@ -759,6 +761,8 @@ Partial Public Class Main_Frm
                 DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
                 Save_Event()
             End If
+            DateTreeView.SelectedNode = DateTreeView.Nodes.Item(Dates_Type)
+            From_TreeView = False
             If DataGridView1.RowCount >= 1 Then
                 ' Column 1 is made current so the grid keeps a valid selection after the removal.
                 DataGridView1.CurrentCell = DataGridView1.Item(1, DataGridView1.CurrentRow.Index)

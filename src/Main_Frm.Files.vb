@@ -241,7 +241,6 @@ Partial Public Class Main_Frm
 
         ' Clearing the tree selects another node; From_TreeView keeps that from choosing a list,
         ' and the shown list's node is selected again so that a click on the other list switches.
-        Dim Was_From_TreeView As Boolean = From_TreeView
         From_TreeView = True
         For Type = 0 To 1
             DateTreeView.Nodes.Item(Type).Nodes.Clear()
@@ -264,7 +263,7 @@ Partial Public Class Main_Frm
             End If
         Next
         DateTreeView.SelectedNode = DateTreeView.Nodes.Item(Dates_Type)
-        From_TreeView = Was_From_TreeView
+        From_TreeView = False
 
         If Row_no >= 0 And Row_no < DataGridView1.RowCount Then
             DataGridView1.CurrentCell = DataGridView1.Item(1, Row_no)

@@ -70,14 +70,13 @@ Partial Public Class Main_Frm
     End Sub
 
     Private Sub DateTreeView_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles DateTreeView.AfterSelect
-        ' Search_Date refills the tree, which selects again; From_TreeView keeps that out.
+        ' Search_Date's refill and a delete change the tree, which selects again; From_TreeView keeps that out.
         If From_TreeView = True Then Exit Sub
 
         ' A root node is a list; an entry's node sits under its list at its row's index.
         Dim List_Index As Integer = If(e.Node.Parent Is Nothing, e.Node.Index, e.Node.Parent.Index)
         Dim Entry_Index As Integer = If(e.Node.Parent Is Nothing, -1, e.Node.Index)
 
-        From_TreeView = True
         If List_Index <> Dates_Type Then
             Dates_Type = List_Index
             Row_no = Entry_Index
@@ -90,7 +89,6 @@ Partial Public Class Main_Frm
         ElseIf Entry_Index >= 0 Then
             DataGridView1.CurrentCell = DataGridView1.Item(1, Entry_Index)
         End If
-        From_TreeView = False
     End Sub
 
     Private Sub OptionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem.Click

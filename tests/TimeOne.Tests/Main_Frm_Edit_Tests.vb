@@ -88,11 +88,13 @@ Public Class Main_Frm_Edit_Tests
     <Fact>
     Public Sub Delete_removes_the_entry_from_the_file_and_tree()
         Write("SD.txt", "Trip,12/20/2030,3:00:00 PM", "Landing,7/20/1969,8:17:00 PM")
+        Write("MD.txt", "Birthday,March, 14,9:00:00 AM")
         Dim Form = Open_Main()
+        Form.DateTreeView.SelectedNode = Form.DateTreeView.Nodes(0).Nodes(1)
 
         Form.DeleteToolStripButton.PerformClick()
 
-        Assert.Equal("Landing,7/20/1969,8:17:00 PM", Read("SD.txt").Trim())
+        Assert.Equal("Trip,12/20/2030,3:00:00 PM", Read("SD.txt").Trim())
         Assert.Equal(1, Form.DateTreeView.Nodes(0).Nodes.Count)
     End Sub
 
